@@ -144,7 +144,7 @@ Partial Friend Class FrmUsbIo
         pitch = 152
         xn = X - 7
         ybit = Y
-        xpn = xn \ pitch * 2
+        xpn = (xn \ pitch) * 2
         xpo = xn Mod pitch
         ' A press counts only past 24 twips into its cell and within the first eight bit
         ' columns.
