@@ -50,7 +50,7 @@ Partial Friend Class FrmUsbIo
             lblInp(ItemNo).ForeColor = System.Drawing.ColorTranslator.FromOle(&HFFFF00)
             lblInp(ItemNo).Enabled = False
         Next ItemNo
-        If USB_IO.ExtIoF = 0 Then
+        If USB_IO.ExtIoF <> 0 Then
             For ItemNo = 0 To 7
                 lblOut(ItemNo).Enabled = True
                 lblInp(ItemNo).Enabled = True

@@ -86,8 +86,8 @@ Public Class WindowTests
     End Sub
 
     <Theory>
-    <InlineData(0, 7)>
-    <InlineData(1, 3)>
+    <InlineData(0, 3)>
+    <InlineData(1, 7)>
     Public Sub Open_clears_the_outputs_and_enables_the_ports_that_the_status_allows(ByVal status As Integer, ByVal lastPort As Integer)
         Plug(status, 0, 0, 0, 0, 0, 0, 0, 0)
         window.cmdOpen.PerformClick()
