@@ -193,7 +193,7 @@ Partial Friend Class FrmUsbIo
 
     Private Sub CmdOutClr_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CmdOutClr.Click
         Dim cmd_port As Short
-        For cmd_port = 0 To 7
+        For cmd_port = 0 To 3
             USB_IO.PortOut(cmd_port, &H0S)
         Next cmd_port
         If USB_IO.ExtIoF Then

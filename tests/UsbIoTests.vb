@@ -146,6 +146,7 @@ Public Class WindowTests
 
     <Fact>
     Public Sub All_Out_Clr_sets_every_output_port_to_0()
+        Plug(1, 0, 0, 0, 0, 0, 0, 0, 0)
         window.cmdOpen.PerformClick()
         USB_IO.PortOut(7, 9)
         window.CmdOutClr.PerformClick()
