@@ -156,8 +156,9 @@ Public Sub AllInit()
     Dim RV, k As Short
     For k = 0 To 8
         Control_data(k) = 0
+        Out_Resv(k) = 0
     Next k
-    ' Eight zero bytes are sent, one for each out port 0-7; Out_Resv is not changed here.
+    ' Eight zero bytes are sent, one for each out port 0-7, and Out_Resv is cleared to match.
     RV = WriteFile(hCNT, Control_data(0), 8, BytesWritten, 0)
     If RV = 0 Then
         ErrMs(1)

@@ -38,7 +38,6 @@ Public Class WindowTests
 
     Public Sub New()
         Plug(0, 5, 0, 0, 0, 0, 0, 0, 0)
-        Array.Clear(USB_IO.Out_Resv, 0, USB_IO.Out_Resv.Length)
         window = Global.USBIOMAU.My.MyProject.Forms.FrmUsbIo
         window.Show()
     End Sub
@@ -91,8 +90,12 @@ Public Class WindowTests
     Public Sub Open_clears_the_outputs_and_enables_the_ports_that_the_status_allows(ByVal status As Integer, ByVal lastPort As Integer)
         Plug(status, 0, 0, 0, 0, 0, 0, 0, 0)
         window.cmdOpen.PerformClick()
+        USB_IO.PortOut(2, 9)
+        window.cmdClose.PerformClick()
+        window.cmdOpen.PerformClick()
         Assert.Equal(CShort(status), USB_IO.ExtIoF)
         Assert.Equal("0 0 0 0 0 0 0 0", Outputs())
+        Assert.Equal(0S, USB_IO.PortQinp(2))
         For port As Short = 0 To 7
             Assert.Equal(&HFFFF, ColorTranslator.ToOle(window.lblOut(port).ForeColor))
             Assert.Equal(&HFFFF00, ColorTranslator.ToOle(window.lblInp(port).ForeColor))
