@@ -6,9 +6,6 @@ Partial Friend Class FrmUsbIo
     Public Sndn As Integer
     '---------------------------------------------------
     Private Sub FrmUsbIo_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        Dim OutData(8) As Byte
-        Dim FlgData(4) As Byte
-
         Top = VB6.TwipsToPixelsY(500)
         Left = VB6.TwipsToPixelsX(200)
         Timer1.Enabled = False
@@ -18,15 +15,10 @@ Partial Friend Class FrmUsbIo
     End Sub
 
     Private Sub FrmUsbIo_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
         ' Stop the timer before closing so no tick reads a closed device.
         Timer1.Enabled = False
 
         USB_IO.USB_Close() 'USB_IO CLOSE
-
-        ' Cancel is passed back unchanged, so closing always goes ahead.
-        eventArgs.Cancel = Cancel
     End Sub
 
     Private Sub FrmUsbIo_FormClosed(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
@@ -85,11 +77,8 @@ Partial Friend Class FrmUsbIo
 
     Private Sub Timer1_Tick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Timer1.Tick
         Dim InpData As String
-        Dim InpFlg(4) As Byte
         Dim ItemNo, BitNo As Short
         Dim GetData As Boolean
-        Dim OutData(8) As Byte
-        Dim FlgData(4) As Byte
 
         USB_IO.GetInPort()
 
@@ -128,13 +117,10 @@ Partial Friend Class FrmUsbIo
     End Sub
 
     Private Sub lblOut_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles lblOut.MouseDown
-        Dim iButton As Short = eventArgs.Button \ &H100000
-        Dim iShift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
         Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
         Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         Dim Index As Short = lblOut.GetIndex(eventSender)
         Dim data As String
-        Dim OutData(16) As Byte
         Dim xpn, ypn As Single
         Dim xpo, ypo As Single
         Dim xed, yed As Short
