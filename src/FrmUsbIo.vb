@@ -89,7 +89,7 @@ Partial Friend Class FrmUsbIo
             ' the bit; bit 0 is the leftmost pair. For example, a port value of 5 shows " 1 0
             ' 1 0 0 0 0 0".
             For BitNo = 0 To 15 Step 2
-                GetData = (USB_IO.Block_Inp_data(ItemNo \ 2) And (CDbl(2) ^ (BitNo \ 2)))
+                GetData = (USB_IO.Block_Inp_data(ItemNo \ 2) And (2 ^ (BitNo \ 2)))
                 If GetData Then
                     ' The Mid statement only overwrites existing characters, so each label
                     ' must already hold 16 characters, as the designer's " 1 1 1 1 1 1 1 1"
@@ -104,7 +104,7 @@ Partial Friend Class FrmUsbIo
         For ItemNo = 0 To 15 Step 2
             InpData = lblOut(ItemNo \ 2).Text
             For BitNo = 0 To 15 Step 2
-                GetData = (USB_IO.Out_Resv(ItemNo \ 2) And (CDbl(2) ^ (BitNo \ 2)))
+                GetData = (USB_IO.Out_Resv(ItemNo \ 2) And (2 ^ (BitNo \ 2)))
                 If GetData Then
                     Mid(InpData, BitNo + 1, 2) = " 1"
                 Else
