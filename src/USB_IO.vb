@@ -26,7 +26,7 @@ Declare Function UsbIo_Open Lib "AdkUsbIo.DLL" () As Integer
 '                
 '  Return    : (VB) "hUSB" is returned as the "Open" Handle. v3  ++++++++++++++++
 '*************************************************************************************
-Declare Function UsbIo_Open_mask Lib "AdkUsbIo.DLL" (ByVal flag As Integer, ByVal Class_Renamed As Byte, ByVal SubClass As Byte, ByVal Vendor As Short, ByVal Product As Short, ByVal bcdDevice As Byte) As Integer
+Declare Function UsbIo_Open_mask Lib "AdkUsbIo.DLL" (ByVal flag As Integer, ByVal [Class] As Byte, ByVal SubClass As Byte, ByVal Vendor As Short, ByVal Product As Short, ByVal bcdDevice As Byte) As Integer
 ''' <summary>
 ''' Only the vendor and product fields are compared when opening, because USB_Open passes
 ''' MASK_VENDOR Or MASK_PRODUCT; class, subclass and bcdDevice are passed as 0 and ignored.
@@ -409,7 +409,7 @@ Public Sub ErrMs(ByRef ErrNo)
     ErrMag = ""
     ' The timer is stopped first so its ticks do no more I/O while the message is shown. The
     ' handles are not closed before End.
-    FRmUsbIo.Timer1.Enabled = False
+    FrmUsbIo.Timer1.Enabled = False
     Select Case ErrNo
         Case 1 : ErrMag = "Write Error (Out Port)"
         Case 2 : ErrMag = "Write Error (In Port Status)"
@@ -423,7 +423,7 @@ Public Sub ErrMs(ByRef ErrNo)
         Case 10 : ErrMag = "Read-in Error (SCI Status)"
     End Select
     MsgBox(ErrMag)
-    FRmUsbIo.Close()
+    FrmUsbIo.Close()
     End
 End Sub
 End Module
