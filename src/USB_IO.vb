@@ -1,4 +1,3 @@
-Imports VB = Microsoft.VisualBasic
 Module USB_IO
 '******** ADK-USB-I/O v3 Module for Visual Basic ************************************
 '                     08-30-2000
